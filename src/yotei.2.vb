@@ -1,0 +1,4 @@
+Partial Public Class yotei
+    Inherits System.Windows.Forms.Form
+
+End Class
