@@ -59,7 +59,7 @@ Module kansuu
         On Error Resume Next
         ' One day after the chosen date. DateAdd carries over month and year ends, so a Saturday
         ' at month end gives the next month's Sunday, "(日)".
-        Select Case Weekday(DateAdd(DateInterval.Day, 1, yotei.hiduke.Text))
+        Select Case Weekday(DateAdd(DateInterval.Day, 1, CDate(yotei.hiduke.Text)))
             Case 1
                 youbiset2 = "(日)"
             Case 2
@@ -80,7 +80,7 @@ Module kansuu
     End Function
     Public Function youbiset3(ByVal youbi As Integer) As String
         On Error Resume Next
-        Select Case Weekday(DateAdd(DateInterval.Day, 2, yotei.hiduke.Text))
+        Select Case Weekday(DateAdd(DateInterval.Day, 2, CDate(yotei.hiduke.Text)))
             Case 1
                 youbiset3 = "(日)"
             Case 2
@@ -101,7 +101,7 @@ Module kansuu
     End Function
     Public Function youbiset4(ByVal youbi As Integer) As String
         On Error Resume Next
-        Select Case Weekday(DateAdd(DateInterval.Day, 3, yotei.hiduke.Text))
+        Select Case Weekday(DateAdd(DateInterval.Day, 3, CDate(yotei.hiduke.Text)))
             Case 1
                 youbiset4 = "(日)"
             Case 2
@@ -122,7 +122,7 @@ Module kansuu
     End Function
     Public Function youbiset5(ByVal youbi As Integer) As String
         On Error Resume Next
-        Select Case Weekday(DateAdd(DateInterval.Day, 4, yotei.hiduke.Text))
+        Select Case Weekday(DateAdd(DateInterval.Day, 4, CDate(yotei.hiduke.Text)))
             Case 1
                 youbiset5 = "(日)"
             Case 2
@@ -144,7 +144,7 @@ Module kansuu
     Public Function youbiset6(ByVal youbi As Integer) As String
         On Error Resume Next
         ' Five days on, the last of the six labels, so a Monday gives Saturday, "(土)".
-        Select Case Weekday(DateAdd(DateInterval.Day, 5, yotei.hiduke.Text))
+        Select Case Weekday(DateAdd(DateInterval.Day, 5, CDate(yotei.hiduke.Text)))
             Case 1
                 youbiset6 = "(日)"
             Case 2

@@ -47,11 +47,11 @@ Partial Public Class yotei
         sg1 = Mid(hidukeMonthCalendar.SelectionRange.Start, 1, 10)
         ' Each day is one day after the one before, so sg1 to sg6 are six consecutive days
         ' starting at the selected date.
-        sg2 = DateAdd(DateInterval.Day, 1, sg1)
-        sg3 = DateAdd(DateInterval.Day, 1, sg2)
-        sg4 = DateAdd(DateInterval.Day, 1, sg3)
-        sg5 = DateAdd(DateInterval.Day, 1, sg4)
-        sg6 = DateAdd(DateInterval.Day, 1, sg5)
+        sg2 = DateAdd(DateInterval.Day, 1, CDate(sg1))
+        sg3 = DateAdd(DateInterval.Day, 1, CDate(sg2))
+        sg4 = DateAdd(DateInterval.Day, 1, CDate(sg3))
+        sg5 = DateAdd(DateInterval.Day, 1, CDate(sg4))
+        sg6 = DateAdd(DateInterval.Day, 1, CDate(sg5))
 
 
         s1 = youbiset1(Weekday(sg1, vbSunday))

@@ -308,7 +308,7 @@ Partial Public Class yotei
         lngCnt = 0
 
         Do
-            lngPos = InStr(lngPos, s, org)
+            lngPos = InStr(CInt(lngPos), s, org)
 
             If lngPos > 0 Then
                 lngPos = lngPos + lngLen

@@ -94,6 +94,9 @@ Partial Public Class yotei
     Dim odbcadpkensaku As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetkensaku As New DataSet
 
+    '六日間表示の各日付(yoteiset で設定し、gridset の検索条件に使う)
+    Dim SELECTG1, SELECTG2, SELECTG3, SELECTG4, SELECTG5, SELECTG6 As Date
+
     ''' <summary>
     ''' InitializeComponent must stay the first step. Any code placed before it that touches a
     ''' control or component field finds Nothing.

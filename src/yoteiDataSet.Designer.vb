@@ -1480,3 +1480,28 @@ Public Class yoteiDataSet
         End Property
     End Class
 End Class
+
+Namespace yoteiDataSetTableAdapters
+    
+    '''<summary>
+    '''Table adapter component for the kubun table, placed on the form by the designer.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class kubunTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean
+    End Class
+    
+    '''<summary>
+    '''Table adapter component for the syori table, placed on the form by the designer.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class syoriTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean
+    End Class
+End Namespace
