@@ -27,7 +27,8 @@ Module Window
 
 #Region "dialogs"
     Private answers As New Queue(Of Action(Of Form))
-    Private ReadOnly answered As New HashSet(Of Form)
+    ' The dialog last answered, while it is still open (Mono shows a file dialog's form again).
+    Private current As Form
     Private ReadOnly shown As New List(Of String)
     Private WithEvents answerTimer As New Timer With {.Interval = 50}
 
@@ -49,15 +50,15 @@ Module Window
     End Function
 
     Private Sub answerTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerTimer.Tick
+        If current IsNot Nothing AndAlso Not current.Visible Then current = Nothing
         For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not dialog.Modal OrElse Not dialog.Visible OrElse answered.Contains(dialog) Then Continue For
-            answered.Add(dialog)
-            Dim text As Object = PrivateField(dialog, "msgbox_text")
-            shown.Add(dialog.Text & "：" & CStr(text))
+            If Not dialog.Modal OrElse Not dialog.Visible OrElse dialog Is current Then Continue For
+            shown.Add(dialog.Text & "：" & CStr(PrivateField(dialog, "msgbox_text")))
             If answers.Count = 0 Then
                 dialog.DialogResult = DialogResult.Cancel
                 Throw New Exception("unexpected dialog: " & shown.Last())
             End If
+            current = dialog
             answers.Dequeue()(dialog)
         Next
     End Sub
