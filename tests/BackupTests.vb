@@ -13,7 +13,7 @@ Module BackupTests
 
     ' A new, empty folder for the files a test writes.
     Private Function Scratch() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "yotei-tests-" & Guid.NewGuid().ToString("N"))
+        Dim folder As String = Path.Combine(Application.StartupPath, "scratch", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Return folder
     End Function

@@ -28,15 +28,17 @@ Module StartTests
     ' Job 2: with one copy of the program running, a second start ends and the first shows
     ' 「スケジュール管理はすでに起動されてます。」 (caption 二重起動禁止).
     Public Sub SecondStart_EndsAndTheRunningCopyWarns()
-        Dim first As Process = StartProgram()
+        Dim first As Process = StartProgram(), second As Process = Nothing
         Try
             WaitForWindow("スケジュール管理")
-            Dim second As Process = StartProgram()
+            second = StartProgram()
             Same(True, second.WaitForExit(60000))
             WaitForWindow("二重起動禁止")
             Same(False, first.HasExited)
         Finally
-            first.Kill()
+            For Each copy As Process In {first, second}
+                If copy IsNot Nothing AndAlso Not copy.HasExited Then copy.Kill()
+            Next
         End Try
     End Sub
 
