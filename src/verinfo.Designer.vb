@@ -76,7 +76,7 @@ Partial Class verinfo
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "verinfo"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "バージョン情報"
         Me.ResumeLayout(False)
         Me.PerformLayout()
