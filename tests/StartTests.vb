@@ -28,6 +28,7 @@ Module StartTests
     ' Job 2: with one copy of the program running, a second start ends and the first shows
     ' 「スケジュール管理はすでに起動されてます。」 (caption 二重起動禁止).
     Public Sub SecondStart_EndsAndTheRunningCopyWarns()
+        Same(False, TopWindows().Contains("""スケジュール管理"""))
         Dim first As Process = StartProgram(), second As Process = Nothing
         Try
             WaitForWindow("スケジュール管理")
@@ -73,14 +74,17 @@ Module StartTests
         Return Process.Start(start)
     End Function
 
-    ' Waits for a top-level window with this title on the X display.
+    ' The top-level windows on the X display, a line each with its title in quotes.
+    Private Function TopWindows() As String
+        Dim start As New ProcessStartInfo("xwininfo", "-root -children") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using lister As Process = Process.Start(start)
+            Return lister.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
     Private Sub WaitForWindow(ByVal title As String)
         Dim deadline As Date = Now.AddSeconds(60)
-        Do
-            Dim start As New ProcessStartInfo("xwininfo", "-root -children") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-            Using lister As Process = Process.Start(start)
-                If lister.StandardOutput.ReadToEnd().Contains("""" & title & """") Then Return
-            End Using
+        Do Until TopWindows().Contains("""" & title & """")
             If Now > deadline Then Throw New Exception("no window " & title)
             Threading.Thread.Sleep(500)
         Loop

@@ -23,6 +23,7 @@ Module Window
             form.Dispose()
         Next
         Global.yotei.My.MyProject.Forms.yotei = Nothing
+        Application.DoEvents()
     End Sub
 
 #Region "dialogs"
