@@ -31,6 +31,7 @@ Module Window
     ' The dialog last answered, while it is still open (Mono shows a file dialog's form again).
     Private current As Form
     Private ReadOnly shown As New List(Of String)
+    Private unexpected As Boolean
     Private WithEvents answerTimer As New Timer With {.Interval = 50}
 
     ''' <summary>
@@ -40,13 +41,14 @@ Module Window
     Function Answering(ByVal stepToRun As Action, ByVal ParamArray replies() As Action(Of Form)) As List(Of String)
         answers = New Queue(Of Action(Of Form))(replies)
         shown.Clear()
+        unexpected = False
         answerTimer.Start()
         Try
             stepToRun()
         Finally
             answerTimer.Stop()
         End Try
-        If answers.Count > 0 Then Throw New Exception(answers.Count & " dialog(s) never opened; shown: " & String.Join(" / ", shown))
+        If answers.Count > 0 OrElse unexpected Then Throw New Exception("dialogs other than answered: " & String.Join(" / ", shown))
         Return New List(Of String)(shown)
     End Function
 
@@ -55,12 +57,13 @@ Module Window
         For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not dialog.Modal OrElse Not dialog.Visible OrElse dialog Is current Then Continue For
             shown.Add(dialog.Text & "：" & CStr(PrivateField(dialog, "msgbox_text")))
+            current = dialog
             If answers.Count = 0 Then
                 dialog.DialogResult = DialogResult.Cancel
-                Throw New Exception("unexpected dialog: " & shown.Last())
+                unexpected = True
+            Else
+                answers.Dequeue()(dialog)
             End If
-            current = dialog
-            answers.Dequeue()(dialog)
         Next
     End Sub
 
