@@ -22,7 +22,7 @@ Namespace Global.System.Data.OleDb
         Public Sub Open()
             Dim path As String = DataSourcePath()
             If Not File.Exists(path) Then Throw New FileNotFoundException("データベースが見つかりません。", path)
-            inner = New SqliteConnection("Data Source=" & path & ";FailIfMissing=True")
+            inner = New SqliteConnection("Data Source=" & path)
             inner.Open()
         End Sub
 
