@@ -208,7 +208,7 @@ Partial Public Class yotei
     End Sub
 
     ''セルダブルクリック時処理
-    Private Sub dataall_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dataall.CellContentDoubleClick
+    Private Sub dataall_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dataall.CellContentDoubleClick, dataall.CellDoubleClick
         On Error Resume Next
         Dim line As Integer
         line = dataall.CurrentCell.RowIndex

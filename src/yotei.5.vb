@@ -337,7 +337,7 @@ Partial Public Class yotei
         ' Resume Next, a missing file does nothing visible.
         myProcess.Start()
     End Sub
-    Private Sub datakensaku_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datakensaku.CellContentDoubleClick
+    Private Sub datakensaku_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles datakensaku.CellContentDoubleClick, datakensaku.CellDoubleClick
         ' With On Error Resume Next, a failing assignment is skipped and the remaining fields are
         ' still filled.
         On Error Resume Next

@@ -90,10 +90,20 @@ Module Window
         Return Nothing
     End Function
 
-    ' Raises a grid's cell double-click on a row, as a user's double-click does.
+    ' Double-clicks a row's first cell as a user does: the grid's tab brought to the front, the
+    ' pointer moved onto the cell, then the button messages of a click and a double-click handed
+    ' to the grid's own WndProc.
     Sub DoubleClickRow(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Item(0, row)
-        grid.GetType().GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+        CType(grid.Parent.Parent, TabControl).SelectedTab = CType(grid.Parent, TabPage)
+        Dim cell As Rectangle = grid.GetCellDisplayRectangle(0, row, False)
+        Dim point As New Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2)
+        Cursor.Position = grid.PointToScreen(point)
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ' WM_LBUTTONDOWN, WM_LBUTTONUP, WM_LBUTTONDBLCLK, WM_LBUTTONUP at the cell's centre.
+        For Each windowMessage As Integer In {&H201, &H202, &H203, &H202}
+            wndProc.Invoke(grid, {Message.Create(grid.Handle, windowMessage, New IntPtr(If(windowMessage = &H202, 0, 1)), New IntPtr(point.Y << 16 Or point.X))})
+        Next
+        Application.DoEvents()
     End Sub
 
     ' Calls one of the window's own handlers by name (for a control the designer keeps hidden).
