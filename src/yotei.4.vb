@@ -97,13 +97,13 @@ Partial Public Class yotei
         If memo2.Text = String.Empty Then
             memomemo = " "
         Else
-            memomemo = memo2.Text
+            memomemo = Join(memo2.Lines, vbCrLf)
         End If
 
         If memo3.Text = String.Empty Then
             memo3memo = " "
         Else
-            memo3memo = memo3.Text
+            memo3memo = Join(memo3.Lines, vbCrLf)
         End If
 
         If syori.SelectedItem = String.Empty Then
@@ -133,7 +133,7 @@ Partial Public Class yotei
             .Parameters.AddWithValue("?", Mid(hidukeMonthCalendar.SelectionRange.Start, 1, 10))
             .Parameters.AddWithValue("?", taitoru.Text)
             .Parameters.AddWithValue("?", kubunmemo)
-            .Parameters.AddWithValue("?", memo1.Text)
+            .Parameters.AddWithValue("?", Join(memo1.Lines, vbCrLf))
             .Parameters.AddWithValue("?", memomemo)
             .Parameters.AddWithValue("?", memo3memo)
             ' memo2memo holds the 処理 selection, not memo 2; it fills the seventh placeholder,
@@ -145,7 +145,7 @@ Partial Public Class yotei
                 .Parameters.AddWithValue("?", Mid(hidukeMonthCalendar.SelectionRange.Start, 1, 10))
                 .Parameters.AddWithValue("?", taitoru.Text)
                 .Parameters.AddWithValue("?", kubunmemo)
-                .Parameters.AddWithValue("?", memo1.Text)
+                .Parameters.AddWithValue("?", Join(memo1.Lines, vbCrLf))
                 .Parameters.AddWithValue("?", memomemo)
                 .Parameters.AddWithValue("?", memo3memo)
                 .Parameters.AddWithValue("?", memo2memo)

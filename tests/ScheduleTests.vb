@@ -28,14 +28,15 @@ Module ScheduleTests
         Same({"会議", "電話"}, Column(form.dataall, 0))
     End Sub
 
-    ' Job 4: 登録 with no 管理No inserts the calendar's date and the form's values, says 登録完了
-    ' and resets the form; the view then shows the entry.
+    ' Job 4: 登録 with no 管理No inserts the calendar's date and the form's values, the memo's
+    ' typed line break (LF here) as CR LF, says 登録完了 and resets the form; the view then shows
+    ' the entry.
     Public Sub Register_InsertsTheEntry()
         AddMasters()
         Dim form As yotei = Open()
         form.hidukeMonthCalendar.SetDate(#12/17/2026#)
         form.taitoru.Text = "会議"
-        form.memo1.Text = "資料" & vbCrLf & "準備"
+        form.memo1.Text = "資料" & vbLf & "準備"
         form.memo3.Text = "三"
         form.kubun.SelectedIndex = 0
         form.syori.SelectedIndex = 1
