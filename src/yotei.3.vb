@@ -484,6 +484,11 @@ Partial Public Class yotei
 
         connection.Close()
 
+        If Err.Number <> 0 Then
+            MessageBox.Show("区分：「" & kubunmasteradd.Text & "」を追加できませんでした。", "区分：「" & kubunmasteradd.Text & "」追加エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         ' The message is built from the text box before it is cleared below.
         MessageBox.Show("区分：「" & kubunmasteradd.Text & "」を追加しました。", "区分：「" & kubunmasteradd.Text & "」追加完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -14,8 +14,8 @@ Partial Public Class yotei
 
     ''処理マスターボタンクリックイベント
     Private Sub syorimasteraddbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles syorimasteraddbutton.Click
-        ' Any failing statement below is skipped and the next one runs, so the State check at the
-        ' end is what closes a connection left open when a command failed after Open.
+        ' Any failing statement below is skipped and the next one runs; a failed insert is caught by
+        ' the Err check after it.
         On Error Resume Next
         Dim icount As Integer
         Dim inumber As Integer
@@ -46,6 +46,11 @@ Partial Public Class yotei
             oleconn.Close()
         End With
 
+        If Err.Number <> 0 Then
+            MessageBox.Show("処理：「" + syorimasteradd.Text + "」を追加できませんでした。", "処理：「" + syorimasteradd.Text + "」追加エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         MessageBox.Show("処理：「" + syorimasteradd.Text + "」を追加しました。", "処理：「" + syorimasteradd.Text + "」追加完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
         syorimasteradd.Text = String.Empty
         ' The grid and the selection lists are rebuilt from the database after the insert so the
@@ -63,7 +68,7 @@ Partial Public Class yotei
     ''「登録する」ボタンの処理
     Private Sub touroku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles touroku.Click
         ' Errors are skipped rather than raised, so a later statement still runs when an earlier
-        ' one fails.
+        ' one fails; Err tells whether the save failed.
         On Error Resume Next
         ''タイトル,メモ、区分が空白ならば「未入力」のメッセージを返す。
         If taitoru.Text = String.Empty Then
@@ -165,6 +170,12 @@ Partial Public Class yotei
                 End If
             End With
         End With
+
+        ' A failed insert or update keeps the form as it is.
+        If Err.Number <> 0 Then
+            MessageBox.Show("登録できませんでした。", "登録エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
 
         MessageBox.Show("登録が完了しました。", "登録完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -269,6 +280,11 @@ Partial Public Class yotei
             olecmd3.ExecuteNonQuery()
             oleconn.Close()
 
+            If Err.Number <> 0 Then
+                MessageBox.Show("区分：「" & DataGridViewkubun.Item(0, riline).Value & "」を削除できませんでした。", "区分：「" & DataGridViewkubun.Item(0, riline).Value & "」削除エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+
             MessageBox.Show("区分：「" & DataGridViewkubun.Item(0, riline).Value & "」を削除しました。", "区分：「" & DataGridViewkubun.Item(0, riline).Value & "」削除完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("区分：「" & DataGridViewkubun.Item(0, riline).Value & "」は削除しません。", "区分：「" & DataGridViewkubun.Item(0, riline).Value & "」削除キャンセル", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -320,6 +336,11 @@ Partial Public Class yotei
             oleconn.Open()
             olecmd3.ExecuteNonQuery()
             oleconn.Close()
+
+            If Err.Number <> 0 Then
+                MessageBox.Show("処理：「" & DataGridViewsyori.Item(0, riline).Value & "」を削除できませんでした。", "処理：「" & DataGridViewsyori.Item(0, riline).Value & "」削除エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
 
             MessageBox.Show("処理：「" & DataGridViewsyori.Item(0, riline).Value & "」を削除しました。", "処理：「" & DataGridViewsyori.Item(0, riline).Value & "」削除完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
@@ -422,7 +443,12 @@ Partial Public Class yotei
         ToolStripProgressBar1.Value = 4
 
         ''処理完了メッセージを表示
-        MessageBox.Show("バックアップ(スケジュール)データを「" & file & "」にCSV出力しました。", "CSV出力完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' Err holds a failure to make or write the file.
+        If Err.Number <> 0 Then
+            MessageBox.Show("バックアップ(スケジュール)データを「" & file & "」にCSV出力できませんでした。", "CSV出力エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            MessageBox.Show("バックアップ(スケジュール)データを「" & file & "」にCSV出力しました。", "CSV出力完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
 
         '切断
         Dim state As Object
@@ -505,7 +531,12 @@ Partial Public Class yotei
         ToolStripProgressBar1.Value = 4
 
         ''処理完了メッセージを表示
-        MessageBox.Show("バックアップ(区分)データを「" & file & "」にCSV出力しました。", "CSV出力完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' Err holds a failure to make or write the file.
+        If Err.Number <> 0 Then
+            MessageBox.Show("バックアップ(区分)データを「" & file & "」にCSV出力できませんでした。", "CSV出力エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            MessageBox.Show("バックアップ(区分)データを「" & file & "」にCSV出力しました。", "CSV出力完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
 
         '切断
         Dim state As Object
@@ -586,7 +617,12 @@ Partial Public Class yotei
         ToolStripProgressBar1.Value = 4
 
         ''処理完了メッセージを表示
-        MessageBox.Show("バックアップ(処理)データを「" & file & "」にCSV出力しました。", "CSV出力完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' Err holds a failure to make or write the file.
+        If Err.Number <> 0 Then
+            MessageBox.Show("バックアップ(処理)データを「" & file & "」にCSV出力できませんでした。", "CSV出力エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            MessageBox.Show("バックアップ(処理)データを「" & file & "」にCSV出力しました。", "CSV出力完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
 
         '切断
         Dim state As Object

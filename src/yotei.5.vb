@@ -423,6 +423,12 @@ Partial Public Class yotei
                 ' True, the existing file is replaced, not merged.
                 My.Computer.FileSystem.CopyFile(filename2, filename1, True)
 
+                If Err.Number <> 0 Then
+                    MessageBox.Show("旧バージョンデータ取込ができませんでした。", _
+                         "旧バージョンデータ取込エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+
                 MessageBox.Show("旧バージョンデータ取込が完了しました。", _
                      "旧バージョンデータ取込完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

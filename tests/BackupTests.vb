@@ -24,7 +24,8 @@ Module BackupTests
     End Function
 
     ' Job 13: スケジュールデータ in the menu and the context menu writes the header and a line a
-    ' row, memo line breaks as vbcrlf, and says where; a cancelled dialog writes nothing.
+    ' row, memo line breaks as vbcrlf, and says where; a cancelled dialog writes nothing, a file
+    ' that cannot be made gives CSV出力エラー.
     Public Sub BackupSchedule_WritesTheCsv()
         AddEntries()
         Dim form As yotei = Open()
@@ -36,6 +37,8 @@ Module BackupTests
         Next
         Same({"スケジュールデータバックアップ："}, Answering(AddressOf form.スケジュールデータToolStripMenuItem.PerformClick, Answer(DialogResult.Cancel)))
         Same(2, Directory.GetFiles(folder).Length)
+        Dim unmade As String = Path.Combine(folder, "なし", "yotei.csv")
+        Same({"スケジュールデータバックアップ：", "CSV出力エラー：バックアップ(スケジュール)データを「" & unmade & "」にCSV出力できませんでした。"}, BackUp(form.スケジュールデータToolStripMenuItem, unmade))
     End Sub
 
     ' Job 14: 区分マスター in the menu and the context menu writes 区分,ナンバー and a line a row.

@@ -22,7 +22,8 @@ Module MasterTests
 
     ' Job 8: 区分マスター in the menu, the context menu and the toolbar shows its setting group;
     ' 追加 inserts with ナンバー = count + 1 and refreshes the lists; 非表示 hides the group; the
-    ' selected 区分 is deleted after はい and kept after いいえ.
+    ' selected 区分 is deleted after はい and kept after いいえ. A rejected insert or delete says so
+    ' and changes nothing.
     Public Sub KubunMaster_AddsAndDeletes()
         AddMasters()
         Dim form As yotei = Open()
@@ -36,6 +37,10 @@ Module MasterTests
 
         form.区分マスターKToolStripMenuItem.PerformClick()
         form.kubunmasteradd.Text = "会議"
+        Execute("create trigger refuse before insert on kubun begin select raise(abort, 'refused'); end;")
+        Same({"区分：「会議」追加エラー：区分：「会議」を追加できませんでした。"}, Answering(AddressOf form.kubunmasteraddbutton.PerformClick, Answer(DialogResult.OK)))
+        Same("2 会議", Rows("select * from kubun").Count & " " & form.kubunmasteradd.Text)
+        Execute("drop trigger refuse;")
         Same({"区分：「会議」追加完了：区分：「会議」を追加しました。"}, Answering(AddressOf form.kubunmasteraddbutton.PerformClick, Answer(DialogResult.OK)))
         Same({"仕事,1", "私用,2", "会議,3"}, Rows("select * from kubun order by ナンバー"))
         Same("False", form.kubunmastergroup.Visible & form.kubunmasteradd.Text)
@@ -47,6 +52,12 @@ Module MasterTests
         Same({"区分：「私用」削除確認：区分：「私用」を削除しますか？", "区分：「私用」削除キャンセル：区分：「私用」は削除しません。"},
              Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click_1"), Answer(DialogResult.No), Answer(DialogResult.OK)))
         Same(3, Rows("select * from kubun").Count)
+        form.DataGridViewkubun.CurrentCell = form.DataGridViewkubun.Item(0, 1)
+        Execute("create trigger refuse before delete on kubun begin select raise(abort, 'refused'); end;")
+        Same({"区分：「私用」削除確認：区分：「私用」を削除しますか？", "区分：「私用」削除エラー：区分：「私用」を削除できませんでした。"},
+             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click_1"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
+        Same(3, Rows("select * from kubun").Count)
+        Execute("drop trigger refuse;")
         form.DataGridViewkubun.CurrentCell = form.DataGridViewkubun.Item(0, 1)
         Same({"区分：「私用」削除確認：区分：「私用」を削除しますか？", "区分：「私用」削除完了：区分：「私用」を削除しました。"},
              Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click_1"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
@@ -68,6 +79,10 @@ Module MasterTests
 
         form.処理マスターSToolStripMenuItem.PerformClick()
         form.syorimasteradd.Text = "保留"
+        Execute("create trigger refuse before insert on syori begin select raise(abort, 'refused'); end;")
+        Same({"処理：「保留」追加エラー：処理：「保留」を追加できませんでした。"}, Answering(AddressOf form.syorimasteraddbutton.PerformClick, Answer(DialogResult.OK)))
+        Same("2 保留", Rows("select * from syori").Count & " " & form.syorimasteradd.Text)
+        Execute("drop trigger refuse;")
         Same({"処理：「保留」追加完了：処理：「保留」を追加しました。"}, Answering(AddressOf form.syorimasteraddbutton.PerformClick, Answer(DialogResult.OK)))
         Same({"未,1", "済,2", "保留,3"}, Rows("select * from syori order by ナンバー"))
         Same("False", form.syorimastergroup.Visible & form.syorimasteradd.Text)
@@ -79,6 +94,12 @@ Module MasterTests
         Same({"処理：「未」削除確認：処理：「未」を削除しますか？", "処理：「未」削除キャンセル：処理：「未」は削除しません。"},
              Answering(Sub() CallHandler(form, "syorimastersakujyobutton_Click"), Answer(DialogResult.No), Answer(DialogResult.OK)))
         Same(3, Rows("select * from syori").Count)
+        form.DataGridViewsyori.CurrentCell = form.DataGridViewsyori.Item(0, 0)
+        Execute("create trigger refuse before delete on syori begin select raise(abort, 'refused'); end;")
+        Same({"処理：「未」削除確認：処理：「未」を削除しますか？", "処理：「未」削除エラー：処理：「未」を削除できませんでした。"},
+             Answering(Sub() CallHandler(form, "syorimastersakujyobutton_Click"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
+        Same(3, Rows("select * from syori").Count)
+        Execute("drop trigger refuse;")
         form.DataGridViewsyori.CurrentCell = form.DataGridViewsyori.Item(0, 0)
         Same({"処理：「未」削除確認：処理：「未」を削除しますか？", "処理：「未」削除完了：処理：「未」を削除しました。"},
              Answering(Sub() CallHandler(form, "syorimastersakujyobutton_Click"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))

@@ -30,7 +30,7 @@ Module ScheduleTests
 
     ' Job 4: 登録 with no 管理No inserts the calendar's date and the form's values, the memo's
     ' typed line break (LF here) as CR LF, says 登録完了 and resets the form; the view then shows
-    ' the entry.
+    ' the entry. A rejected insert says 登録エラー and keeps the form.
     Public Sub Register_InsertsTheEntry()
         AddMasters()
         Dim form As yotei = Open()
@@ -40,6 +40,10 @@ Module ScheduleTests
         form.memo3.Text = "三"
         form.kubun.SelectedIndex = 0
         form.syori.SelectedIndex = 1
+        Execute("create trigger refuse before insert on yotei begin select raise(abort, 'refused'); end;")
+        Same({"登録エラー：登録できませんでした。"}, Answering(AddressOf form.touroku.PerformClick, Answer(DialogResult.OK)))
+        Same("0 会議", Rows("select * from yotei").Count & " " & form.taitoru.Text)
+        Execute("drop trigger refuse;")
         Same({"登録完了：登録が完了しました。"}, Answering(AddressOf form.touroku.PerformClick, Answer(DialogResult.OK)))
         Same({"1,2026/12/17,会議,仕事,資料" & vbCrLf & "準備, ,三,済"}, Rows("select * from yotei"))
         Same(Today.ToString("yyyy/MM/dd"), form.hiduke.Text)

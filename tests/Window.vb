@@ -41,6 +41,7 @@ Module Window
     Function Answering(ByVal stepToRun As Action, ByVal ParamArray replies() As Action(Of Form)) As List(Of String)
         answers = New Queue(Of Action(Of Form))(replies)
         shown.Clear()
+        current = Nothing
         unexpected = False
         answerTimer.Start()
         Try
