@@ -157,8 +157,8 @@ Partial Public Class yotei
         For gridset1 = 0 To gridsetview.RowCount
             ' Each appointment becomes one line: the first 10 characters of タイトル, then 区分, then
             ' the first 10 characters of メモ1 with line breaks turned into spaces, then 処理, with
-            ' full-width colons between and a blank line after.
-            basic1 = basic1 & Mid(gridsetview.Item(0, gridset1).Value, 1, 10) & "：" & gridsetview.Item(1, gridset1).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset1).Value, vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset1).Value & vbCr & vbLf & vbCr & vbLf
+            ' full-width colons between and a blank line after. & "" reads a null as empty text.
+            basic1 = basic1 & Mid(gridsetview.Item(0, gridset1).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset1).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset1).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset1).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
         ' yoteidatagridview1 shows days one to three in columns 0 to 2, and yoteidatagridview2
@@ -182,7 +182,7 @@ Partial Public Class yotei
         basic2 = ""
 
         For gridset2 = 0 To gridsetview.RowCount
-            basic2 = basic2 & Mid(gridsetview.Item(0, gridset2).Value, 1, 10) & "：" & gridsetview.Item(1, gridset2).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset2).Value, vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset2).Value & vbCr & vbLf & vbCr & vbLf
+            basic2 = basic2 & Mid(gridsetview.Item(0, gridset2).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset2).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset2).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset2).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
         yoteidatagridview1.Item(1, 0).Value = basic2
@@ -204,7 +204,7 @@ Partial Public Class yotei
         basic3 = ""
 
         For gridset3 = 0 To gridsetview.RowCount
-            basic3 = basic3 & Mid(gridsetview.Item(0, gridset3).Value, 1, 10) & "：" & gridsetview.Item(1, gridset3).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset3).Value, vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset3).Value & vbCr & vbLf & vbCr & vbLf
+            basic3 = basic3 & Mid(gridsetview.Item(0, gridset3).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset3).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset3).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset3).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
         yoteidatagridview1.Item(2, 0).Value = basic3
@@ -225,7 +225,7 @@ Partial Public Class yotei
         basic4 = ""
 
         For gridset4 = 0 To gridsetview.RowCount
-            basic4 = basic4 & Mid(gridsetview.Item(0, gridset4).Value, 1, 10) & "：" & gridsetview.Item(1, gridset4).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset4).Value, vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset4).Value & vbCr & vbLf & vbCr & vbLf
+            basic4 = basic4 & Mid(gridsetview.Item(0, gridset4).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset4).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset4).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset4).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
         yoteidatagridview2.Item(0, 0).Value = basic4
@@ -246,7 +246,7 @@ Partial Public Class yotei
         basic5 = ""
 
         For gridset5 = 0 To gridsetview.RowCount
-            basic5 = basic5 & Mid(gridsetview.Item(0, gridset5).Value, 1, 10) & "：" & gridsetview.Item(1, gridset5).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset5).Value, vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset5).Value & vbCr & vbLf & vbCr & vbLf
+            basic5 = basic5 & Mid(gridsetview.Item(0, gridset5).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset5).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset5).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset5).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
         yoteidatagridview2.Item(1, 0).Value = basic5
@@ -268,7 +268,7 @@ Partial Public Class yotei
         basic6 = ""
 
         For gridset6 = 0 To gridsetview.RowCount
-            basic6 = basic6 & Mid(gridsetview.Item(0, gridset6).Value, 1, 10) & "：" & gridsetview.Item(1, gridset6).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset6).Value, vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset6).Value & vbCr & vbLf & vbCr & vbLf
+            basic6 = basic6 & Mid(gridsetview.Item(0, gridset6).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset6).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset6).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset6).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
         yoteidatagridview2.Item(2, 0).Value = basic6

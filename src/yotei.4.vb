@@ -230,11 +230,11 @@ Partial Public Class yotei
         youbi.Text = youbiset(Microsoft.VisualBasic.Weekday(hidukeMonthCalendar.SelectionStart))
         ' The cell positions must follow dataall's column order: title, 区分, memo 1, 処理, memo 2,
         ' memo 3, 管理No.
-        taitoru.Text = CType(dataall.Rows(line).Cells(0).Value, String)
+        taitoru.Text = dataall.Rows(line).Cells(0).Value & ""
         kubun.Text = CType(dataall.Rows(line).Cells(1).Value, String)
         ' The text vbcrlf is turned back into a line break, the reverse of what the CSV export
         ' writes.
-        memo1.Text = Replace(CType(dataall.Rows(line).Cells(2).Value, String), "vbcrlf", vbCrLf)
+        memo1.Text = Replace(dataall.Rows(line).Cells(2).Value & "", "vbcrlf", vbCrLf)
         syori.Text = CType(dataall.Rows(line).Cells(3).Value, String)
         ' LTrim removes the single space stored for a blank memo, along with any other leading
         ' spaces.

@@ -348,11 +348,11 @@ Partial Public Class yotei
         hiduke.Text = datakensaku.Item(1, gyou).Value
         ' Weekday counts Sunday as day 1 by default, giving 1 to 7.
         youbi.Text = youbiset(Weekday(hiduke.Text))
-        taitoru.Text = datakensaku.Item(2, gyou).Value
+        taitoru.Text = datakensaku.Item(2, gyou).Value & ""
         kubun.Text = datakensaku.Item(3, gyou).Value
         ' Memo line breaks are stored as the literal text "vbcrlf" and are turned back into CR LF
         ' here.
-        memo1.Text = Replace(datakensaku.Item(4, gyou).Value, "vbcrlf", vbCrLf)
+        memo1.Text = Replace(datakensaku.Item(4, gyou).Value & "", "vbcrlf", vbCrLf)
         syori.Text = datakensaku.Item(7, gyou).Value
         memo2.Text = LTrim(Replace(datakensaku.Item(5, gyou).Value, "vbcrlf", vbCrLf))
         memo3.Text = LTrim(Replace(datakensaku.Item(6, gyou).Value, "vbcrlf", vbCrLf))

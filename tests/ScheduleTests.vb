@@ -14,16 +14,19 @@ Module ScheduleTests
     End Sub
 
     ' Job 3: picking a date redraws the date, the weekday, the six days (on over the year's end)
-    ' with each day's entries, 「タイトル：区分：メモ1：処理」 a line, and the 詳細 list.
+    ' with each day's entries, 「タイトル：区分：メモ1：処理」 a line (an empty タイトル and メモ1
+    ' stored as null included), and the 詳細 list.
     Public Sub PickDate_ShowsThatDaysEntries()
         AddEntries()
+        Execute("insert into yotei(日付,区分,メモ2,メモ3,処理) values('2026/12/30','私用',' ',' ','済');")
         Dim form As yotei = Open()
         form.hidukeMonthCalendar.SetDate(#12/29/2026#)
         Same("2026/12/29", form.hiduke.Text)
         Same("(火)", form.youbi.Text)
         Same({"2026/12/29(火)", "2026/12/30(水)", "2026/12/31(木)", "2027/01/01(金)", "2027/01/02(土)", "2027/01/03(日)"}, Headers(form))
         Same("会議：仕事：資料 準備：未" & vbCrLf & vbCrLf & "電話：私用：田中さん：済" & vbCrLf & vbCrLf, form.yoteidatagridview1.Item(0, 0).Value)
-        Same("", form.yoteidatagridview1.Item(1, 0).Value)
+        Same("：私用：：済" & vbCrLf & vbCrLf, form.yoteidatagridview1.Item(1, 0).Value)
+        Same("", form.yoteidatagridview1.Item(2, 0).Value)
         Same("初詣：私用：神社：済" & vbCrLf & vbCrLf, form.yoteidatagridview2.Item(1, 0).Value)
         Same({"会議", "電話"}, Column(form.dataall, 0))
     End Sub
@@ -69,7 +72,8 @@ Module ScheduleTests
     End Sub
 
     ' Job 6: a double-click on a 詳細 row fills the form (vbcrlf back to line breaks, the blank
-    ' memo's space dropped); 登録 then updates that 管理No and adds no row.
+    ' memo's space dropped); 登録 then updates that 管理No and adds no row. An entry with タイトル
+    ' and メモ1 null opens with them empty.
     Public Sub Edit_UpdatesTheEntryItWasOpenedFrom()
         AddMasters()
         Execute("insert into yotei(日付,タイトル,区分,メモ1,メモ2,メモ3,処理) values" &
@@ -84,6 +88,11 @@ Module ScheduleTests
         form.syori.SelectedIndex = 1
         Answering(AddressOf form.touroku.PerformClick, Answer(DialogResult.OK))
         Same({"1,2026/12/17,定例会議,仕事,資料" & vbCrLf & "準備, ,三,済", "2,2026/12/17,電話,私用,田中さん, , ,済"}, Rows("select * from yotei order by 管理No"))
+        Execute("insert into yotei(日付,区分,メモ2,メモ3,処理) values('2026/12/17','私用',' ',' ','済');")
+        form.hidukeMonthCalendar.SetDate(#12/17/2026#)
+        DoubleClickRow(form.dataall, 1)
+        DoubleClickRow(form.dataall, 2)
+        Same("|私用|||||済|3", Fields(form))
     End Sub
 
     ' Job 10: 区分・処理検索 lists the entries with both values, by 日付.
@@ -109,7 +118,8 @@ Module ScheduleTests
         Same({"会議室予約", "会議"}, Column(form.datakensaku, 2))
     End Sub
 
-    ' Job 12: a double-click on a search result fills the form for editing, 管理No included.
+    ' Job 12: a double-click on a search result fills the form for editing, 管理No included, an
+    ' empty タイトル and メモ1 stored as null as well.
     Public Sub OpenSearchResult_FillsTheForm()
         AddEntries()
         Dim form As yotei = Open()
@@ -119,6 +129,12 @@ Module ScheduleTests
         DoubleClickRow(form.datakensaku, 1)
         Same("2026/12/29(火)", form.hiduke.Text & form.youbi.Text)
         Same("会議|仕事|資料" & vbCrLf & "準備||三||未|1", Fields(form))
+        Execute("insert into yotei(日付,区分,メモ2,メモ3,処理) values('2026/12/31','仕事',' ',' ','未');")
+        form.kubun2.SelectedItem = "仕事"
+        form.syori2.SelectedItem = "未"
+        form.kensaku.PerformClick()
+        DoubleClickRow(form.datakensaku, 2)
+        Same("|仕事|||||未|5", Fields(form))
     End Sub
 
     ' タイトル|区分|メモ1|メモ2|メモ3|(blank)|処理|管理No as the form shows them.
