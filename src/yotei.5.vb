@@ -30,8 +30,11 @@ Partial Public Class yotei
                     csvfilename = OpenFileDialog1.FileName
 
                     ' Encoding.Default is the system ANSI code page, so backup files must be saved
-                    ' in that code page for Japanese text to read correctly.
-                    Dim sr1 As New System.IO.StreamReader(csvfilename, System.Text.Encoding.Default)
+                    ' in that code page for Japanese text to read correctly. The parser reads quoted
+                    ' fields (a comma inside, a doubled quote) and plain ones, spaces kept.
+                    Dim sr1 As New FileIO.TextFieldParser(csvfilename, System.Text.Encoding.Default)
+                    sr1.SetDelimiters(",")
+                    sr1.TrimWhiteSpace = False
                     Dim colnum1 As Integer
                     ' This ReadLine consumes the first line, so the loop below starts at the
                     ' second. Columns = commas + 1 after quotes are removed, so "x","y" gives 2.
@@ -43,9 +46,9 @@ Partial Public Class yotei
                     For k = 1 To colnum1
                         datarestore.Columns.Add("", "")
                     Next
-                    Do Until sr1.Peek() = -1
+                    Do Until sr1.EndOfData
                         Dim data1 As String()
-                        data1 = Split(Replace(Replace(sr1.ReadLine, """", ""), vbCrLf, " "), ",")
+                        data1 = sr1.ReadFields
                         datarestore.Rows.Add(data1)
                     Loop
                     sr1.Close()
@@ -69,18 +72,19 @@ Partial Public Class yotei
                 End With
 
                 Dim filename4 As String
-                Dim sr4 As StreamReader
-                Dim line4 As String
-                ' If the dialog was cancelled, FileName is still empty, so the StreamReader throws
+                Dim sr4 As FileIO.TextFieldParser
+                Dim line4 As String()
+                ' If the dialog was cancelled, FileName is still empty, so the parser throws
                 ' and control jumps to Catch, and the later master lists are not offered.
                 filename4 = OpenFileDialog1.FileName
-                sr4 = New StreamReader(filename4, System.Text.Encoding.Default)
-                While sr4.EndOfStream = False
-                    line4 = sr4.ReadLine
-                    ' Split breaks on every comma, so a field containing a comma spreads over
-                    ' extra cells and shifts every column after it.
-                    datarestore.Rows.Add(line4.Split(","))
+                sr4 = New FileIO.TextFieldParser(filename4, System.Text.Encoding.Default)
+                sr4.SetDelimiters(",")
+                sr4.TrimWhiteSpace = False
+                While sr4.EndOfData = False
+                    line4 = sr4.ReadFields
+                    datarestore.Rows.Add(line4)
                 End While
+                sr4.Close()
 
                 Dim i4 As Integer
                 ' Row 0 holds the CSV header line and is skipped.
@@ -131,7 +135,9 @@ Partial Public Class yotei
                 If filret = DialogResult.OK Then
                     csvfilename = OpenFileDialog1.FileName
 
-                    Dim sr1 As New System.IO.StreamReader(csvfilename, System.Text.Encoding.Default)
+                    Dim sr1 As New FileIO.TextFieldParser(csvfilename, System.Text.Encoding.Default)
+                    sr1.SetDelimiters(",")
+                    sr1.TrimWhiteSpace = False
                     Dim colnum1 As Integer
                     colnum1 = CntStr(Replace(sr1.ReadLine, """", ""), ",") + 1
 
@@ -141,9 +147,9 @@ Partial Public Class yotei
                     For k = 1 To colnum1
                         datarestore.Columns.Add("", "")
                     Next
-                    Do Until sr1.Peek() = -1
+                    Do Until sr1.EndOfData
                         Dim data1 As String()
-                        data1 = Split(Replace(Replace(sr1.ReadLine, """", ""), vbCrLf, " "), ",")
+                        data1 = sr1.ReadFields
                         datarestore.Rows.Add(data1)
                     Loop
                     sr1.Close()
@@ -158,14 +164,17 @@ Partial Public Class yotei
                 End With
 
                 Dim filename2 As String
-                Dim sr2 As StreamReader
-                Dim line2 As String
+                Dim sr2 As FileIO.TextFieldParser
+                Dim line2 As String()
                 filename2 = OpenFileDialog1.FileName
-                sr2 = New StreamReader(filename2, System.Text.Encoding.Default)
-                While sr2.EndOfStream = False
-                    line2 = sr2.ReadLine
-                    datarestore.Rows.Add(line2.Split(","))
+                sr2 = New FileIO.TextFieldParser(filename2, System.Text.Encoding.Default)
+                sr2.SetDelimiters(",")
+                sr2.TrimWhiteSpace = False
+                While sr2.EndOfData = False
+                    line2 = sr2.ReadFields
+                    datarestore.Rows.Add(line2)
                 End While
+                sr2.Close()
 
                 Dim i2 As Integer
                 For i2 = 1 To datarestore.Rows.Count - 1
@@ -215,7 +224,9 @@ Partial Public Class yotei
                 If filret = DialogResult.OK Then
                     csvfilename = OpenFileDialog1.FileName
 
-                    Dim sr1 As New System.IO.StreamReader(csvfilename, System.Text.Encoding.Default)
+                    Dim sr1 As New FileIO.TextFieldParser(csvfilename, System.Text.Encoding.Default)
+                    sr1.SetDelimiters(",")
+                    sr1.TrimWhiteSpace = False
                     Dim colnum1 As Integer
                     colnum1 = CntStr(Replace(sr1.ReadLine, """", ""), ",") + 1
 
@@ -225,9 +236,9 @@ Partial Public Class yotei
                     For k = 1 To colnum1
                         datarestore.Columns.Add("", "")
                     Next
-                    Do Until sr1.Peek() = -1
+                    Do Until sr1.EndOfData
                         Dim data1 As String()
-                        data1 = Split(Replace(Replace(sr1.ReadLine, """", ""), vbCrLf, " "), ",")
+                        data1 = sr1.ReadFields
                         datarestore.Rows.Add(data1)
                     Loop
                     sr1.Close()
@@ -242,14 +253,17 @@ Partial Public Class yotei
                 End With
 
                 Dim filename3 As String
-                Dim sr3 As StreamReader
-                Dim line3 As String
+                Dim sr3 As FileIO.TextFieldParser
+                Dim line3 As String()
                 filename3 = OpenFileDialog1.FileName
-                sr3 = New StreamReader(filename3, System.Text.Encoding.Default)
-                While sr3.EndOfStream = False
-                    line3 = sr3.ReadLine
-                    datarestore.Rows.Add(line3.Split(","))
+                sr3 = New FileIO.TextFieldParser(filename3, System.Text.Encoding.Default)
+                sr3.SetDelimiters(",")
+                sr3.TrimWhiteSpace = False
+                While sr3.EndOfData = False
+                    line3 = sr3.ReadFields
+                    datarestore.Rows.Add(line3)
                 End While
+                sr3.Close()
 
                 Dim i3 As Integer
                 For i3 = 1 To datarestore.Rows.Count - 1

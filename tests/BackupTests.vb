@@ -8,7 +8,7 @@ Module BackupTests
     Private Sub AddEntries()
         AddMasters()
         Execute("insert into yotei(日付,タイトル,区分,メモ1,メモ2,メモ3,処理) values" &
-                "('2026/12/29','会議','仕事','資料' || char(13,10) || '準備',' ','三','未'),('2026/12/30','電話','私用','田中さん',' ',' ','済');")
+                "('2026/12/29','会議','仕事','資料' || char(13,10) || '準備',' ','三','未'),('2026/12/30','""至急"" 電話, FAX','私用',null,' ',' ','済');")
     End Sub
 
     ' A new, empty folder for the files a test writes.
@@ -24,8 +24,8 @@ Module BackupTests
     End Function
 
     ' Job 13: スケジュールデータ in the menu and the context menu writes the header and a line a
-    ' row, memo line breaks as vbcrlf, and says where; a cancelled dialog writes nothing, a file
-    ' that cannot be made gives CSV出力エラー.
+    ' row, text in quotes (a quote doubled), memo line breaks as vbcrlf, and says where; a
+    ' cancelled dialog writes nothing, a file that cannot be made gives CSV出力エラー.
     Public Sub BackupSchedule_WritesTheCsv()
         AddEntries()
         Dim form As yotei = Open()
@@ -33,7 +33,8 @@ Module BackupTests
         For Each item As ToolStripItem In {form.スケジュールデータToolStripMenuItem, form.ToolStripMenuItem8}
             Dim file As String = Path.Combine(folder, item.Name & ".csv")
             Same({"スケジュールデータバックアップ：", "CSV出力完了：バックアップ(スケジュール)データを「" & file & "」にCSV出力しました。"}, BackUp(item, file))
-            Same({"管理No,日付,タイトル,区分,メモ1,メモ2,メモ3,処理", "1,2026/12/29,会議,仕事,資料vbcrlf準備, ,三,未", "2,2026/12/30,電話,私用,田中さん, , ,済"}, IO.File.ReadAllLines(file))
+            Same({"管理No,日付,タイトル,区分,メモ1,メモ2,メモ3,処理", "1,2026/12/29,""会議"",""仕事"",""資料vbcrlf準備"","" "",""三"",""未""",
+                  "2,2026/12/30,""""""至急"""" 電話, FAX"",""私用"","""","" "","" "",""済"""}, IO.File.ReadAllLines(file))
         Next
         Same({"スケジュールデータバックアップ："}, Answering(AddressOf form.スケジュールデータToolStripMenuItem.PerformClick, Answer(DialogResult.Cancel)))
         Same(2, Directory.GetFiles(folder).Length)
@@ -41,30 +42,33 @@ Module BackupTests
         Same({"スケジュールデータバックアップ：", "CSV出力エラー：バックアップ(スケジュール)データを「" & unmade & "」にCSV出力できませんでした。"}, BackUp(form.スケジュールデータToolStripMenuItem, unmade))
     End Sub
 
-    ' Job 14: 区分マスター in the menu and the context menu writes 区分,ナンバー and a line a row.
+    ' Job 14: 区分マスター in the menu and the context menu writes 区分,ナンバー and a line a row,
+    ' 区分 in quotes.
     Public Sub BackupKubun_WritesTheCsv()
         AddMasters()
         Dim form As yotei = Open()
         For Each item As ToolStripItem In {form.区分マスターNToolStripMenuItem, form.ToolStripMenuItem9}
             Dim file As String = Path.Combine(Scratch(), "kubun.csv")
             Same({"区分マスターバックアップ：", "CSV出力完了：バックアップ(区分)データを「" & file & "」にCSV出力しました。"}, BackUp(item, file))
-            Same({"区分,ナンバー", "仕事,1", "私用,2"}, IO.File.ReadAllLines(file))
+            Same({"区分,ナンバー", """仕事"",1", """私用"",2"}, IO.File.ReadAllLines(file))
         Next
     End Sub
 
-    ' Job 15: 処理マスター in the menu and the context menu writes 処理,ナンバー and a line a row.
+    ' Job 15: 処理マスター in the menu and the context menu writes 処理,ナンバー and a line a row,
+    ' 処理 in quotes.
     Public Sub BackupSyori_WritesTheCsv()
         AddMasters()
         Dim form As yotei = Open()
         For Each item As ToolStripItem In {form.ショリマスターPToolStripMenuItem, form.ToolStripMenuItem10}
             Dim file As String = Path.Combine(Scratch(), "syori.csv")
             Same({"処理マスターバックアップ：", "CSV出力完了：バックアップ(処理)データを「" & file & "」にCSV出力しました。"}, BackUp(item, file))
-            Same({"処理,ナンバー", "未,1", "済,2"}, IO.File.ReadAllLines(file))
+            Same({"処理,ナンバー", """未"",1", """済"",2"}, IO.File.ReadAllLines(file))
         Next
     End Sub
 
-    ' Job 16: the three backups restored into an empty database bring back every row, and the
-    ' memo's line break comes back when the entry is opened.
+    ' Job 16: the three backups restored into an empty database bring back every row, quoted
+    ' text with its comma and quotes, and the memo's line break comes back when the entry is
+    ' opened.
     Public Sub Restore_BringsBackTheBackups()
         AddEntries()
         Dim form As yotei = Open()
