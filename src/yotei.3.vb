@@ -154,7 +154,7 @@ Partial Public Class yotei
 
         ' The cells are read back from gridsetview after binding, so column indexes 0 to 3 follow
         ' the select list order タイトル, 区分, メモ1, 処理.
-        For gridset1 = 0 To gridsetview.RowCount
+        For gridset1 = 0 To gridsetview.RowCount - 1
             ' Each appointment becomes one line: the first 10 characters of タイトル, then 区分, then
             ' the first 10 characters of メモ1 with line breaks turned into spaces, then 処理, with
             ' full-width colons between and a blank line after. & "" reads a null as empty text.
@@ -181,7 +181,7 @@ Partial Public Class yotei
         Dim gridset2 As Integer, basic2 As String
         basic2 = ""
 
-        For gridset2 = 0 To gridsetview.RowCount
+        For gridset2 = 0 To gridsetview.RowCount - 1
             basic2 = basic2 & Mid(gridsetview.Item(0, gridset2).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset2).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset2).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset2).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
@@ -203,7 +203,7 @@ Partial Public Class yotei
         Dim gridset3 As Integer, basic3 As String
         basic3 = ""
 
-        For gridset3 = 0 To gridsetview.RowCount
+        For gridset3 = 0 To gridsetview.RowCount - 1
             basic3 = basic3 & Mid(gridsetview.Item(0, gridset3).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset3).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset3).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset3).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
@@ -224,7 +224,7 @@ Partial Public Class yotei
         Dim gridset4 As Integer, basic4 As String
         basic4 = ""
 
-        For gridset4 = 0 To gridsetview.RowCount
+        For gridset4 = 0 To gridsetview.RowCount - 1
             basic4 = basic4 & Mid(gridsetview.Item(0, gridset4).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset4).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset4).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset4).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
@@ -245,7 +245,7 @@ Partial Public Class yotei
         Dim gridset5 As Integer, basic5 As String
         basic5 = ""
 
-        For gridset5 = 0 To gridsetview.RowCount
+        For gridset5 = 0 To gridsetview.RowCount - 1
             basic5 = basic5 & Mid(gridsetview.Item(0, gridset5).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset5).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset5).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset5).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
@@ -267,7 +267,7 @@ Partial Public Class yotei
         Dim gridset6 As Integer, basic6 As String
         basic6 = ""
 
-        For gridset6 = 0 To gridsetview.RowCount
+        For gridset6 = 0 To gridsetview.RowCount - 1
             basic6 = basic6 & Mid(gridsetview.Item(0, gridset6).Value & "", 1, 10) & "：" & gridsetview.Item(1, gridset6).Value & "：" & Mid(Replace(gridsetview.Item(2, gridset6).Value & "", vbCrLf, " "), 1, 10) & "：" & gridsetview.Item(3, gridset6).Value & vbCr & vbLf & vbCr & vbLf
         Next
 
@@ -452,8 +452,8 @@ Partial Public Class yotei
     Private Sub kubunmasteraddbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kubunmasteraddbutton.Click
         On Error Resume Next
 
-        ' The new ナンバー is the current row count plus one. For example, 3 rows give 4 and an empty
-        ' table gives 1, so new entries sort last.
+        ' The new ナンバー is the last row's ナンバー (the grid is in ナンバー order) plus one, and an
+        ' empty table gives 1, so new entries sort last.
         Dim lastkubunrecord As Integer = DataGridViewkubun.RowCount
 
         Dim idormax As Integer
@@ -461,7 +461,7 @@ Partial Public Class yotei
         If lastkubunrecord = 0 Then
             idormax = 1
         Else
-            idormax = lastkubunrecord + 1
+            idormax = DataGridViewkubun.Item(1, lastkubunrecord - 1).Value + 1
         End If
         Dim connection As New System.Data.OleDb.OleDbConnection
 

@@ -21,12 +21,12 @@ Partial Public Class yotei
         Dim inumber As Integer
         icount = Me.DataGridViewsyori.RowCount
 
-        ' The new 処理 row's ナンバー is the grid's row count plus one; 0 rows gives 1 and 3 rows gives
-        ' 4.
+        ' The new 処理 row's ナンバー is the last row's ナンバー (the grid is in ナンバー order) plus one;
+        ' 0 rows gives 1.
         If icount = 0 Then
             inumber = 1
         Else
-            inumber = icount + 1
+            inumber = Me.DataGridViewsyori.Item(1, icount - 1).Value + 1
         End If
 
         Dim oleconn As OleDbConnection = New OleDbConnection() '接続

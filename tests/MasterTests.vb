@@ -21,7 +21,7 @@ Module MasterTests
     End Sub
 
     ' Job 8: 区分マスター in the menu, the context menu and the toolbar shows its setting group;
-    ' 追加 inserts with ナンバー = count + 1 and refreshes the lists; 非表示 hides the group; the
+    ' 追加 inserts with ナンバー = the last + 1 and refreshes the lists; 非表示 hides the group; the
     ' selected 区分 is deleted after はい and kept after いいえ. A rejected insert or delete says so
     ' and changes nothing.
     Public Sub KubunMaster_AddsAndDeletes()
