@@ -424,15 +424,15 @@ Partial Public Class yotei
             ' line. Text fields are quoted, a quote in them doubled, so a comma stays in its field.
             sw1.Write(DataGridViewbackup.Item(0, i).Value & ",")
             sw1.Write(DataGridViewbackup.Item(1, i).Value & ",")
-            sw1.Write("""" & Replace(DataGridViewbackup.Item(2, i).Value & "", """", """""") & """,")
-            sw1.Write("""" & Replace(DataGridViewbackup.Item(3, i).Value & "", """", """""") & """,")
+            sw1.Write(CsvQuote(DataGridViewbackup.Item(2, i).Value) & ",")
+            sw1.Write(CsvQuote(DataGridViewbackup.Item(3, i).Value) & ",")
             ' Columns 4 to 6 are メモ1 to メモ3; their line breaks become the text vbcrlf so each
             ' record stays on one line of the CSV.
-            sw1.Write("""" & Replace(Replace(DataGridViewbackup.Item(4, i).Value & "", vbCrLf, "vbcrlf"), """", """""") & """,")
-            sw1.Write("""" & Replace(Replace(DataGridViewbackup.Item(5, i).Value & "", vbCrLf, "vbcrlf"), """", """""") & """,")
-            sw1.Write("""" & Replace(Replace(DataGridViewbackup.Item(6, i).Value & "", vbCrLf, "vbcrlf"), """", """""") & """,")
+            sw1.Write(CsvQuote(Replace(DataGridViewbackup.Item(4, i).Value & "", vbCrLf, "vbcrlf")) & ",")
+            sw1.Write(CsvQuote(Replace(DataGridViewbackup.Item(5, i).Value & "", vbCrLf, "vbcrlf")) & ",")
+            sw1.Write(CsvQuote(Replace(DataGridViewbackup.Item(6, i).Value & "", vbCrLf, "vbcrlf")) & ",")
             ' WriteLine on the last field ends the record.
-            sw1.WriteLine("""" & Replace(DataGridViewbackup.Item(7, i).Value & "", """", """""") & """")
+            sw1.WriteLine(CsvQuote(DataGridViewbackup.Item(7, i).Value))
         Next i
 
         ToolStripProgressBar1.Value = 3
@@ -519,7 +519,7 @@ Partial Public Class yotei
         ''データ部出力
         For i As Integer = 0 To DataGridViewbackup.RowCount - 1
             ' Two fields per row, in the same order as the header 区分,ナンバー, 区分 quoted.
-            sw1.Write("""" & Replace(DataGridViewbackup.Item(0, i).Value & "", """", """""") & """,")
+            sw1.Write(CsvQuote(DataGridViewbackup.Item(0, i).Value) & ",")
             sw1.WriteLine(DataGridViewbackup.Item(1, i).Value)
         Next i
 
@@ -604,7 +604,7 @@ Partial Public Class yotei
 
         ''データ部出力
         For i As Integer = 0 To DataGridViewbackup.RowCount - 1
-            sw1.Write("""" & Replace(DataGridViewbackup.Item(0, i).Value & "", """", """""") & """,")
+            sw1.Write(CsvQuote(DataGridViewbackup.Item(0, i).Value) & ",")
             ' Two fields per row, in the same order as the header 処理,ナンバー, 処理 quoted.
             sw1.WriteLine(DataGridViewbackup.Item(1, i).Value)
         Next i

@@ -30,11 +30,8 @@ Partial Public Class yotei
                     csvfilename = OpenFileDialog1.FileName
 
                     ' Encoding.Default is the system ANSI code page, so backup files must be saved
-                    ' in that code page for Japanese text to read correctly. The parser reads quoted
-                    ' fields (a comma inside, a doubled quote) and plain ones, spaces kept.
-                    Dim sr1 As New FileIO.TextFieldParser(csvfilename, System.Text.Encoding.Default)
-                    sr1.SetDelimiters(",")
-                    sr1.TrimWhiteSpace = False
+                    ' in that code page for Japanese text to read correctly.
+                    Dim sr1 As FileIO.TextFieldParser = CsvParser(csvfilename)
                     Dim colnum1 As Integer
                     ' This ReadLine consumes the first line, so the loop below starts at the
                     ' second. Columns = commas + 1 after quotes are removed, so "x","y" gives 2.
@@ -77,9 +74,7 @@ Partial Public Class yotei
                 ' If the dialog was cancelled, FileName is still empty, so the parser throws
                 ' and control jumps to Catch, and the later master lists are not offered.
                 filename4 = OpenFileDialog1.FileName
-                sr4 = New FileIO.TextFieldParser(filename4, System.Text.Encoding.Default)
-                sr4.SetDelimiters(",")
-                sr4.TrimWhiteSpace = False
+                sr4 = CsvParser(filename4)
                 While sr4.EndOfData = False
                     line4 = sr4.ReadFields
                     datarestore.Rows.Add(line4)
@@ -135,9 +130,7 @@ Partial Public Class yotei
                 If filret = DialogResult.OK Then
                     csvfilename = OpenFileDialog1.FileName
 
-                    Dim sr1 As New FileIO.TextFieldParser(csvfilename, System.Text.Encoding.Default)
-                    sr1.SetDelimiters(",")
-                    sr1.TrimWhiteSpace = False
+                    Dim sr1 As FileIO.TextFieldParser = CsvParser(csvfilename)
                     Dim colnum1 As Integer
                     colnum1 = CntStr(Replace(sr1.ReadLine, """", ""), ",") + 1
 
@@ -167,9 +160,7 @@ Partial Public Class yotei
                 Dim sr2 As FileIO.TextFieldParser
                 Dim line2 As String()
                 filename2 = OpenFileDialog1.FileName
-                sr2 = New FileIO.TextFieldParser(filename2, System.Text.Encoding.Default)
-                sr2.SetDelimiters(",")
-                sr2.TrimWhiteSpace = False
+                sr2 = CsvParser(filename2)
                 While sr2.EndOfData = False
                     line2 = sr2.ReadFields
                     datarestore.Rows.Add(line2)
@@ -224,9 +215,7 @@ Partial Public Class yotei
                 If filret = DialogResult.OK Then
                     csvfilename = OpenFileDialog1.FileName
 
-                    Dim sr1 As New FileIO.TextFieldParser(csvfilename, System.Text.Encoding.Default)
-                    sr1.SetDelimiters(",")
-                    sr1.TrimWhiteSpace = False
+                    Dim sr1 As FileIO.TextFieldParser = CsvParser(csvfilename)
                     Dim colnum1 As Integer
                     colnum1 = CntStr(Replace(sr1.ReadLine, """", ""), ",") + 1
 
@@ -256,9 +245,7 @@ Partial Public Class yotei
                 Dim sr3 As FileIO.TextFieldParser
                 Dim line3 As String()
                 filename3 = OpenFileDialog1.FileName
-                sr3 = New FileIO.TextFieldParser(filename3, System.Text.Encoding.Default)
-                sr3.SetDelimiters(",")
-                sr3.TrimWhiteSpace = False
+                sr3 = CsvParser(filename3)
                 While sr3.EndOfData = False
                     line3 = sr3.ReadFields
                     datarestore.Rows.Add(line3)
@@ -330,6 +317,24 @@ Partial Public Class yotei
             End If
         Loop While lngPos <> 0
         CntStr = lngCnt
+    End Function
+
+    ''' <summary>
+    ''' A reader of a backup CSV in Encoding.Default: fields split at commas, a quoted field may
+    ''' hold a comma and a doubled quote, and spaces are kept (a blank memo is one space).
+    ''' </summary>
+    Private Function CsvParser(ByVal filename As String) As FileIO.TextFieldParser
+        Dim parser As New FileIO.TextFieldParser(filename, System.Text.Encoding.Default)
+        parser.SetDelimiters(",")
+        parser.TrimWhiteSpace = False
+        Return parser
+    End Function
+
+    ''' <summary>
+    ''' A text field as a backup CSV writes it: in quotes, a quote inside doubled, a null empty.
+    ''' </summary>
+    Private Function CsvQuote(ByVal value As Object) As String
+        CsvQuote = """" & Replace(value & "", """", """""") & """"
     End Function
 
     Private Sub kubunmasternarabikaebutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kubunmasternarabikaebutton.Click
