@@ -1,4 +1,0 @@
-Partial Public Class yotei
-    Inherits System.Windows.Forms.Form
-
-End Class
