@@ -40,7 +40,7 @@ Partial Class yotei
         Me.バックアップToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.スケジュールデータToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.区分マスターNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ショリマスターPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.処理マスターPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.レストアRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.終了XToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.旧バージョンデータ取込ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -197,7 +197,7 @@ Partial Class yotei
         '
         'バックアップToolStripMenuItem
         '
-        Me.バックアップToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.スケジュールデータToolStripMenuItem, Me.区分マスターNToolStripMenuItem, Me.ショリマスターPToolStripMenuItem})
+        Me.バックアップToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.スケジュールデータToolStripMenuItem, Me.区分マスターNToolStripMenuItem, Me.処理マスターPToolStripMenuItem})
         Me.バックアップToolStripMenuItem.Image = Global.yotei.My.Resources.Resources.backup_png
         Me.バックアップToolStripMenuItem.Name = "バックアップToolStripMenuItem"
         Me.バックアップToolStripMenuItem.Size = New System.Drawing.Size(179, 22)
@@ -216,11 +216,11 @@ Partial Class yotei
         Me.区分マスターNToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.区分マスターNToolStripMenuItem.Text = "区分マスター(&A)"
         '
-        'ショリマスターPToolStripMenuItem
+        '処理マスターPToolStripMenuItem
         '
-        Me.ショリマスターPToolStripMenuItem.Name = "ショリマスターPToolStripMenuItem"
-        Me.ショリマスターPToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
-        Me.ショリマスターPToolStripMenuItem.Text = "処理マスター(&C)"
+        Me.処理マスターPToolStripMenuItem.Name = "処理マスターPToolStripMenuItem"
+        Me.処理マスターPToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.処理マスターPToolStripMenuItem.Text = "処理マスター(&C)"
         '
         'レストアRToolStripMenuItem
         '

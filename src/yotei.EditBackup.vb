@@ -55,7 +55,7 @@ Partial Public Class yotei
         syorimasteradd.Text = String.Empty
         ' The grid and the selection lists are rebuilt from the database after the insert so the
         ' new value shows at once.
-        syorimasterhihyuji()
+        syorimasterhihyouji()
         masterupdate()
         listset()
         Dim state As Object
@@ -87,8 +87,8 @@ Partial Public Class yotei
 
         ''各ボックスが空白なら「 」を代入(メモ1以外)
         Dim kubunmemo As String
-        Dim memomemo As String
         Dim memo2memo As String
+        Dim syorimemo As String
         Dim memo3memo As String
 
         If kubun.SelectedItem = String.Empty Then
@@ -100,9 +100,9 @@ Partial Public Class yotei
         ' Blank memo 2 and memo 3 are saved as a single space; the double-click loader strips it
         ' again with LTrim.
         If memo2.Text = String.Empty Then
-            memomemo = " "
+            memo2memo = " "
         Else
-            memomemo = Join(memo2.Lines, vbCrLf)
+            memo2memo = Join(memo2.Lines, vbCrLf)
         End If
 
         If memo3.Text = String.Empty Then
@@ -112,9 +112,9 @@ Partial Public Class yotei
         End If
 
         If syori.SelectedItem = String.Empty Then
-            memo2memo = " "
+            syorimemo = " "
         Else
-            memo2memo = syori.SelectedItem.ToString
+            syorimemo = syori.SelectedItem.ToString
         End If
 
         ' 接続 
@@ -139,11 +139,9 @@ Partial Public Class yotei
             .Parameters.AddWithValue("?", taitoru.Text)
             .Parameters.AddWithValue("?", kubunmemo)
             .Parameters.AddWithValue("?", Join(memo1.Lines, vbCrLf))
-            .Parameters.AddWithValue("?", memomemo)
-            .Parameters.AddWithValue("?", memo3memo)
-            ' memo2memo holds the 処理 selection, not memo 2; it fills the seventh placeholder,
-            ' which maps to 処理.
             .Parameters.AddWithValue("?", memo2memo)
+            .Parameters.AddWithValue("?", memo3memo)
+            .Parameters.AddWithValue("?", syorimemo)
             With olecmd2
                 ''-----データの修正部分-----
                 .CommandText = "update yotei set 日付=?,タイトル=?,区分=?,メモ1=?,メモ2=?,メモ3=?,処理=? where 管理No=?;"
@@ -151,9 +149,9 @@ Partial Public Class yotei
                 .Parameters.AddWithValue("?", taitoru.Text)
                 .Parameters.AddWithValue("?", kubunmemo)
                 .Parameters.AddWithValue("?", Join(memo1.Lines, vbCrLf))
-                .Parameters.AddWithValue("?", memomemo)
-                .Parameters.AddWithValue("?", memo3memo)
                 .Parameters.AddWithValue("?", memo2memo)
+                .Parameters.AddWithValue("?", memo3memo)
+                .Parameters.AddWithValue("?", syorimemo)
                 ' The last value matches the placeholder in where 管理No=?, so it must stay after
                 ' the seven field values.
                 .Parameters.AddWithValue("?", kanrino.Text)
@@ -244,7 +242,7 @@ Partial Public Class yotei
     End Sub
 
     ''区分マスター１件削除処理
-    Private Sub kubunmastersakujyobutton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kubunmastersakujyobutton.Click
+    Private Sub kubunmastersakujyobutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kubunmastersakujyobutton.Click
         On Error Resume Next
         kubunmastersakujyobutton.Enabled = False
         ''選択された行を特定
@@ -347,7 +345,7 @@ Partial Public Class yotei
             MessageBox.Show("処理：「" & DataGridViewsyori.Item(0, riline).Value & "」は削除しません。", "処理：「" & DataGridViewsyori.Item(0, riline).Value & "」削除キャンセル", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
-        syorimasterhihyuji()
+        syorimasterhihyouji()
         masterupdate()
         listset()
         Dim state As Object
@@ -378,9 +376,9 @@ Partial Public Class yotei
              " order by yotei.管理No;"
 
         'アダプタの設定 
-        odbcadpbackup = New OleDbDataAdapter(sqlstrsbackup, oleconn)
+        oledbadpbackup = New OleDbDataAdapter(sqlstrsbackup, oleconn)
         ' データセットに値を格納
-        odbcadpbackup.Fill(dtsetbackup, "backupyotei")
+        oledbadpbackup.Fill(dtsetbackup, "backupyotei")
         'グリッドとしてVIEW!
         With Me.DataGridViewbackup
             .DataSource = dtsetbackup.Tables(0)
@@ -483,9 +481,9 @@ Partial Public Class yotei
              " order by kubun.ナンバー;"
 
         'アダプタの設定 
-        odbcadpbackup = New OleDbDataAdapter(sqlstrsbackup, oleconn)
+        oledbadpbackup = New OleDbDataAdapter(sqlstrsbackup, oleconn)
         ' データセットに値を格納
-        odbcadpbackup.Fill(dtsetbackup, "backupkubun")
+        oledbadpbackup.Fill(dtsetbackup, "backupkubun")
         'グリッドとしてVIEW!
         With Me.DataGridViewbackup
             ' Tables(0) is the kubun result only because Reset cleared the dataset first.
@@ -550,7 +548,7 @@ Partial Public Class yotei
     End Sub
 
     ''処理マスターCSV出力処理
-    Private Sub ショリマスターPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ショリマスターPToolStripMenuItem.Click, ToolStripMenuItem10.Click
+    Private Sub 処理マスターPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 処理マスターPToolStripMenuItem.Click, ToolStripMenuItem10.Click
         On Error Resume Next
         ToolStripProgressBar1.Minimum = 0
         ToolStripProgressBar1.Maximum = 4
@@ -569,9 +567,9 @@ Partial Public Class yotei
              " order by syori.ナンバー;"
 
         'アダプタの設定 
-        odbcadpbackup = New OleDbDataAdapter(sqlstrsbackup, oleconn)
+        oledbadpbackup = New OleDbDataAdapter(sqlstrsbackup, oleconn)
         ' データセットに値を格納
-        odbcadpbackup.Fill(dtsetbackup, "backupsyori")
+        oledbadpbackup.Fill(dtsetbackup, "backupsyori")
         'グリッドとしてVIEW!
         With Me.DataGridViewbackup
             ' Tables(0) is the syori result only because Reset cleared the dataset first.
@@ -638,12 +636,12 @@ Partial Public Class yotei
     '検索ボタン押下時処理
     Private Sub kensaku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kensaku.Click
         On Error Resume Next
-        Dim kugtaitle As String
+        Dim kubuntaitle As String
         Dim syoritaitle As String
         Dim exsqlstring As String
 
         ' With nothing selected these are Nothing and are handled below.
-        kugtaitle = CType(kubun2.SelectedItem, String)
+        kubuntaitle = CType(kubun2.SelectedItem, String)
         syoritaitle = CType(syori2.SelectedItem, String)
 
         ' 接続 
@@ -660,13 +658,13 @@ Partial Public Class yotei
              " order by yotei.日付;"
 
         'アダプタの設定 
-        odbcadpkensaku = New OleDbDataAdapter(exsqlstring, oleconn)
+        oledbadpkensaku = New OleDbDataAdapter(exsqlstring, oleconn)
         ' A missing selection is sent as an empty string, which matches only rows whose 区分 or 処理
         ' is empty. Both conditions must match, in placeholder order 区分 then 処理.
-        odbcadpkensaku.SelectCommand.Parameters.AddWithValue("?", If(kugtaitle, String.Empty))
-        odbcadpkensaku.SelectCommand.Parameters.AddWithValue("?", If(syoritaitle, String.Empty))
+        oledbadpkensaku.SelectCommand.Parameters.AddWithValue("?", If(kubuntaitle, String.Empty))
+        oledbadpkensaku.SelectCommand.Parameters.AddWithValue("?", If(syoritaitle, String.Empty))
         ' データセットに値を格納
-        odbcadpkensaku.Fill(dtsetkensaku, "backupkensaku")
+        oledbadpkensaku.Fill(dtsetkensaku, "backupkensaku")
         'グリッドとしてVIEW!
         With Me.datakensaku
             .DataSource = dtsetkensaku.Tables(0)

@@ -400,13 +400,13 @@ Partial Public Class yotei
         dtsetkensaku.Reset()
         Dim strsql As String = "select yotei.管理No,yotei.日付,yotei.タイトル,yotei.区分,yotei.メモ1,yotei.メモ2,yotei.メモ3,yotei.処理 from yotei where yotei.タイトル like ? order by yotei.日付;"
 
-        odbcadpkensaku = New OleDbDataAdapter(strsql, oledbcon)
+        oledbadpkensaku = New OleDbDataAdapter(strsql, oledbcon)
         ' The title is sent as a parameter, so it is not parsed as SQL, but a % or _ typed by the
         ' user still acts as a wildcard. Empty text gives "%%", which matches every non-null
         ' title.
-        odbcadpkensaku.SelectCommand.Parameters.AddWithValue("?", "%" & sword & "%")
+        oledbadpkensaku.SelectCommand.Parameters.AddWithValue("?", "%" & sword & "%")
         ' Fill opens and closes the connection itself.
-        odbcadpkensaku.Fill(dtsetkensaku, "taitorukensaku")
+        oledbadpkensaku.Fill(dtsetkensaku, "taitorukensaku")
         datakensaku.DataSource = dtsetkensaku.Tables(0)
 
     End Sub

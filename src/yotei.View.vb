@@ -1,7 +1,7 @@
 Partial Public Class yotei
     Inherits System.Windows.Forms.Form
 
-#Region "Form1_Load"
+#Region "yotei_Load"
     Private Sub yotei_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On Error Resume Next lets later steps run even when an earlier one fails. masterupdate
         ' must come before listset because listset reads the grids that masterupdate fills.
@@ -126,12 +126,12 @@ Partial Public Class yotei
         ' the order of AddWithValue calls decides the binding.
         selsetall = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridsetall = New System.Data.OleDb.OleDbDataAdapter(selsetall, connection)
+        oledbadpgridsetall = New System.Data.OleDb.OleDbDataAdapter(selsetall, connection)
         ' The trailing % makes LIKE match any 日付 text that starts with the date string, so stored
         ' dates must begin in the same format that hiduke.Text produces.
-        odbcadpgridsetall.SelectCommand.Parameters.AddWithValue("@hiduke", hiduke.Text & "%")
+        oledbadpgridsetall.SelectCommand.Parameters.AddWithValue("@hiduke", hiduke.Text & "%")
 
-        odbcadpgridsetall.Fill(dtsetgridsetall, "gridsetall")
+        oledbadpgridsetall.Fill(dtsetgridsetall, "gridsetall")
 
         dataall.DataSource = dtsetgridsetall.Tables(0)
 
@@ -140,12 +140,12 @@ Partial Public Class yotei
 
         sg1 = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg1, connection)
+        oledbadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg1, connection)
         ' SELECTG1 holds a midnight time, so concatenating it yields the date text alone, and the
         ' pattern becomes that date followed by %.
-        odbcadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG1 & "%")
+        oledbadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG1 & "%")
 
-        odbcadpgridset.Fill(dtsetgridset, "gridset")
+        oledbadpgridset.Fill(dtsetgridset, "gridset")
 
         gridsetview.DataSource = dtsetgridset.Tables(0)
 
@@ -171,10 +171,10 @@ Partial Public Class yotei
 
         sg2 = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg2, connection)
-        odbcadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG2 & "%")
+        oledbadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg2, connection)
+        oledbadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG2 & "%")
 
-        odbcadpgridset.Fill(dtsetgridset, "gridset")
+        oledbadpgridset.Fill(dtsetgridset, "gridset")
 
         gridsetview.DataSource = dtsetgridset.Tables(0)
 
@@ -193,10 +193,10 @@ Partial Public Class yotei
 
         sg3 = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg3, connection)
-        odbcadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG3 & "%")
+        oledbadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg3, connection)
+        oledbadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG3 & "%")
 
-        odbcadpgridset.Fill(dtsetgridset, "gridset")
+        oledbadpgridset.Fill(dtsetgridset, "gridset")
 
         gridsetview.DataSource = dtsetgridset.Tables(0)
 
@@ -214,10 +214,10 @@ Partial Public Class yotei
 
         sg4 = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg4, connection)
-        odbcadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG4 & "%")
+        oledbadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg4, connection)
+        oledbadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG4 & "%")
 
-        odbcadpgridset.Fill(dtsetgridset, "gridset")
+        oledbadpgridset.Fill(dtsetgridset, "gridset")
 
         gridsetview.DataSource = dtsetgridset.Tables(0)
 
@@ -235,10 +235,10 @@ Partial Public Class yotei
 
         sg5 = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg5, connection)
-        odbcadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG5 & "%")
+        oledbadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg5, connection)
+        oledbadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG5 & "%")
 
-        odbcadpgridset.Fill(dtsetgridset, "gridset")
+        oledbadpgridset.Fill(dtsetgridset, "gridset")
 
         gridsetview.DataSource = dtsetgridset.Tables(0)
 
@@ -257,10 +257,10 @@ Partial Public Class yotei
 
         sg6 = "select yotei.タイトル,yotei.区分,yotei.メモ1,yotei.処理,yotei.メモ2,yotei.メモ3,yotei.管理No from yotei where yotei.日付 like ? order by yotei.管理No;"
 
-        odbcadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg6, connection)
-        odbcadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG6 & "%")
+        oledbadpgridset = New System.Data.OleDb.OleDbDataAdapter(sg6, connection)
+        oledbadpgridset.SelectCommand.Parameters.AddWithValue("@hiduke", SELECTG6 & "%")
 
-        odbcadpgridset.Fill(dtsetgridset, "gridset")
+        oledbadpgridset.Fill(dtsetgridset, "gridset")
 
         gridsetview.DataSource = dtsetgridset.Tables(0)
 
@@ -401,11 +401,11 @@ Partial Public Class yotei
     Private Sub syorimasterunviewbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles syorimasterunviewbutton.Click
         On Error Resume Next
 
-        Call syorimasterhihyuji()
+        Call syorimasterhihyouji()
 
     End Sub
 
-    Private Sub syorimasterhihyuji()
+    Private Sub syorimasterhihyouji()
         On Error Resume Next
 
         syorimastergroup.Visible = False
@@ -419,7 +419,7 @@ Partial Public Class yotei
     Private Sub masterupdate()
         On Error Resume Next
 
-        Dim selsuubun, selsuusyor As String
+        Dim selkubun, selsyori As String
 
         ' Both datasets are reset so that a reload replaces the rows instead of adding to them.
         dtsetkubun.Reset()
@@ -431,19 +431,19 @@ Partial Public Class yotei
         connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\yotei.mdb"
 
         ' Ordering by ナンバー sets the order of the grid and of the lists built from it.
-        selsuubun = "select kubun.区分,kubun.ナンバー from kubun order by kubun.ナンバー;"
+        selkubun = "select kubun.区分,kubun.ナンバー from kubun order by kubun.ナンバー;"
 
-        odbcadpkubun = New System.Data.OleDb.OleDbDataAdapter(selsuubun, connection)
+        oledbadpkubun = New System.Data.OleDb.OleDbDataAdapter(selkubun, connection)
 
-        odbcadpkubun.Fill(dtsetkubun, "kubun")
+        oledbadpkubun.Fill(dtsetkubun, "kubun")
 
         DataGridViewkubun.DataSource = dtsetkubun.Tables(0)
 
-        selsuusyor = "select syori.処理,syori.ナンバー from syori order by syori.ナンバー;"
+        selsyori = "select syori.処理,syori.ナンバー from syori order by syori.ナンバー;"
 
-        odbcadpsyori = New System.Data.OleDb.OleDbDataAdapter(selsuusyor, connection)
+        oledbadpsyori = New System.Data.OleDb.OleDbDataAdapter(selsyori, connection)
 
-        odbcadpsyori.Fill(dtsetsyori, "syori")
+        oledbadpsyori.Fill(dtsetsyori, "syori")
 
         DataGridViewsyori.DataSource = dtsetsyori.Tables(0)
 

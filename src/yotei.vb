@@ -28,7 +28,7 @@ Partial Public Class yotei
     Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents スケジュールデータToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 区分マスターNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ショリマスターPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 処理マスターPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents バックアップToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
@@ -68,30 +68,30 @@ Partial Public Class yotei
     ''' constructed. Each one lives as long as the form, so a repeated Fill adds rows to what is
     ''' already there unless the table is cleared first.
     ''' </summary>
-    Dim odbcadpkubun As System.Data.OleDb.OleDbDataAdapter
+    Dim oledbadpkubun As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetkubun As New DataSet
 
-    Dim odbcadpsyori As System.Data.OleDb.OleDbDataAdapter
+    Dim oledbadpsyori As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetsyori As New DataSet
 
-    Dim odbcadpgridset As System.Data.OleDb.OleDbDataAdapter
+    Dim oledbadpgridset As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetgridset As New DataSet
 
-    Dim odbcadpgridsetall As System.Data.OleDb.OleDbDataAdapter
+    Dim oledbadpgridsetall As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetgridsetall As New DataSet
 
     ''' <summary>
     ''' This pair is kept separate from the display pairs above, so filling it for a backup leaves
     ''' the grids bound to the other DataSets untouched.
     ''' </summary>
-    Dim odbcadpbackup As System.Data.OleDb.OleDbDataAdapter
+    Dim oledbadpbackup As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetbackup As New DataSet
 
     ''' <summary>
     ''' This search pair has its own DataSet, so search results never mix rows into the DataSets
     ''' shown on the other tabs.
     ''' </summary>
-    Dim odbcadpkensaku As System.Data.OleDb.OleDbDataAdapter
+    Dim oledbadpkensaku As System.Data.OleDb.OleDbDataAdapter
     Dim dtsetkensaku As New DataSet
 
     '六日間表示の各日付(yoteiset で設定し、gridset の検索条件に使う)

@@ -59,7 +59,7 @@ Module BackupTests
     Public Sub BackupSyori_WritesTheCsv()
         AddMasters()
         Dim form As yotei = Open()
-        For Each item As ToolStripItem In {form.ショリマスターPToolStripMenuItem, form.ToolStripMenuItem10}
+        For Each item As ToolStripItem In {form.処理マスターPToolStripMenuItem, form.ToolStripMenuItem10}
             Dim file As String = Path.Combine(Scratch(), "syori.csv")
             Same({"処理マスターバックアップ：", "CSV出力完了：バックアップ(処理)データを「" & file & "」にCSV出力しました。"}, BackUp(item, file))
             Same({"処理,ナンバー", """未"",1", """済"",2"}, IO.File.ReadAllLines(file))
@@ -76,7 +76,7 @@ Module BackupTests
         Dim files() As String = {Path.Combine(folder, "yotei.csv"), Path.Combine(folder, "kubun.csv"), Path.Combine(folder, "syori.csv")}
         BackUp(form.スケジュールデータToolStripMenuItem, files(0))
         BackUp(form.区分マスターNToolStripMenuItem, files(1))
-        BackUp(form.ショリマスターPToolStripMenuItem, files(2))
+        BackUp(form.処理マスターPToolStripMenuItem, files(2))
         Dim before As List(Of String) = Rows("select 日付,タイトル,区分,replace(メモ1,char(13,10),'vbcrlf'),メモ2,メモ3,処理 from yotei order by 管理No")
         FreshDatabase()
 

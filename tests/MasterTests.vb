@@ -50,17 +50,17 @@ Module MasterTests
         form.マスター表示MToolStripMenuItem.PerformClick()
         form.DataGridViewkubun.CurrentCell = form.DataGridViewkubun.Item(0, 1)
         Same({"区分：「私用」削除確認：区分：「私用」を削除しますか？", "区分：「私用」削除キャンセル：区分：「私用」は削除しません。"},
-             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click_1"), Answer(DialogResult.No), Answer(DialogResult.OK)))
+             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click"), Answer(DialogResult.No), Answer(DialogResult.OK)))
         Same(3, Rows("select * from kubun").Count)
         form.DataGridViewkubun.CurrentCell = form.DataGridViewkubun.Item(0, 1)
         Execute("create trigger refuse before delete on kubun begin select raise(abort, 'refused'); end;")
         Same({"区分：「私用」削除確認：区分：「私用」を削除しますか？", "区分：「私用」削除エラー：区分：「私用」を削除できませんでした。"},
-             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click_1"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
+             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
         Same(3, Rows("select * from kubun").Count)
         Execute("drop trigger refuse;")
         form.DataGridViewkubun.CurrentCell = form.DataGridViewkubun.Item(0, 1)
         Same({"区分：「私用」削除確認：区分：「私用」を削除しますか？", "区分：「私用」削除完了：区分：「私用」を削除しました。"},
-             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click_1"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
+             Answering(Sub() CallHandler(form, "kubunmastersakujyobutton_Click"), Answer(DialogResult.Yes), Answer(DialogResult.OK)))
         Same({"仕事,1", "会議,3"}, Rows("select * from kubun order by ナンバー"))
         Same({"仕事", "会議"}, Items(form.kubun))
     End Sub
