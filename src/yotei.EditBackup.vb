@@ -58,8 +58,6 @@ Partial Public Class yotei
         syorimasterhihyouji()
         masterupdate()
         listset()
-        Dim state As Object
-        state = oleconn.State
         If oleconn.State = ConnectionState.Open Then
             oleconn.Close()
         End If
@@ -182,8 +180,6 @@ Partial Public Class yotei
         yoteiformreset()
         listset()
         yoteiset()
-        Dim state As Object
-        state = oleconn.State
         If oleconn.State = ConnectionState.Open Then
             oleconn.Close()
         End If
@@ -229,16 +225,16 @@ Partial Public Class yotei
         ' The cell positions must follow dataall's column order: title, 区分, memo 1, 処理, memo 2,
         ' memo 3, 管理No.
         taitoru.Text = dataall.Rows(line).Cells(0).Value & ""
-        kubun.Text = CType(dataall.Rows(line).Cells(1).Value, String)
+        kubun.Text = dataall.Rows(line).Cells(1).Value
         ' The text vbcrlf is turned back into a line break, the reverse of what the CSV export
         ' writes.
         memo1.Text = Replace(dataall.Rows(line).Cells(2).Value & "", "vbcrlf", vbCrLf)
-        syori.Text = CType(dataall.Rows(line).Cells(3).Value, String)
+        syori.Text = dataall.Rows(line).Cells(3).Value
         ' LTrim removes the single space stored for a blank memo, along with any other leading
         ' spaces.
-        memo2.Text = LTrim(Replace(CType(dataall.Rows(line).Cells(4).Value, String), "vbcrlf", vbCrLf))
-        memo3.Text = LTrim(Replace(CType(dataall.Rows(line).Cells(5).Value, String), "vbcrlf", vbCrLf))
-        kanrino.Text = CType(dataall.Rows(line).Cells(6).Value, String)
+        memo2.Text = LTrim(Replace(dataall.Rows(line).Cells(4).Value, "vbcrlf", vbCrLf))
+        memo3.Text = LTrim(Replace(dataall.Rows(line).Cells(5).Value, "vbcrlf", vbCrLf))
+        kanrino.Text = dataall.Rows(line).Cells(6).Value
     End Sub
 
     ''区分マスター１件削除処理
@@ -292,8 +288,6 @@ Partial Public Class yotei
         kubunmasterhihyouji()
         masterupdate()
         listset()
-        Dim state As Object
-        state = oleconn.State
         If oleconn.State = ConnectionState.Open Then
             oleconn.Close()
         End If
@@ -348,8 +342,6 @@ Partial Public Class yotei
         syorimasterhihyouji()
         masterupdate()
         listset()
-        Dim state As Object
-        state = oleconn.State
         If oleconn.State = ConnectionState.Open Then
             oleconn.Close()
         End If
@@ -449,8 +441,6 @@ Partial Public Class yotei
         End If
 
         '切断
-        Dim state As Object
-        state = oleconn.State
 
         ' Fill opens and closes the connection itself when given a closed one, so this only acts
         ' if something else left it open.
@@ -537,8 +527,6 @@ Partial Public Class yotei
         End If
 
         '切断
-        Dim state As Object
-        state = oleconn.State
 
         If oleconn.State = ConnectionState.Open Then
             oleconn.Close()
@@ -623,8 +611,6 @@ Partial Public Class yotei
         End If
 
         '切断
-        Dim state As Object
-        state = oleconn.State
 
         If oleconn.State = ConnectionState.Open Then
             oleconn.Close()
@@ -641,8 +627,8 @@ Partial Public Class yotei
         Dim exsqlstring As String
 
         ' With nothing selected these are Nothing and are handled below.
-        kubuntaitle = CType(kubun2.SelectedItem, String)
-        syoritaitle = CType(syori2.SelectedItem, String)
+        kubuntaitle = kubun2.SelectedItem
+        syoritaitle = syori2.SelectedItem
 
         ' 接続 
         Dim oleconn As OleDbConnection = New OleDbConnection()
